@@ -69,6 +69,8 @@ Public Class CurucuruCube
 
                 intCount += 1
             Loop
+            ' Dir gives the files in the folder's own order; the cube shows them by file name.
+            If Not m_strFileNames Is Nothing Then Array.Sort(m_strFileNames)
 
         End Set
     End Property
