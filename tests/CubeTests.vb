@@ -90,9 +90,13 @@ Public Class CubeTests
             Using objCube As New CurucuruCube
                 objCube.FileType = "bmp"
                 objCube.DataPath = strPath
+                Dim objShown As Image = Nothing
                 For Each clr As Color In {Color.Red, Color.Lime, Color.Blue, Color.Cyan, Color.Yellow, Color.Red}
                     Tick(objCube.Timer1)
                     Assert.Equal(clr.ToArgb(), CType(objCube.PictureBox1.Image, Bitmap).GetPixel(0, 0).ToArgb())
+                    ' The image that was shown before is disposed once the next one takes its place.
+                    If Not objShown Is Nothing Then Assert.Throws(Of ArgumentException)(Function() objShown.Width)
+                    objShown = objCube.PictureBox1.Image
                 Next
             End Using
 

@@ -15,6 +15,7 @@ Public Class CurucuruCube
     Private m_strDataPath As String
     Private m_strFileNames() As String
     Private m_strType As String = "png"
+    Private m_objFs As IO.FileStream
 
     ''' <summary>
     ''' The timer is enabled by the designer, so this runs from creation; with no file list it does
@@ -27,9 +28,14 @@ Public Class CurucuruCube
                 m_intIndex = 0
             End If
 
-            Dim objFs As New IO.FileStream(m_strDataPath & "\" & m_strFileNames(m_intIndex), IO.FileMode.Open, IO.FileAccess.Read)
-            Me.PictureBox1.Image = Image.FromStream(objFs)
-            objFs.Close()
+            ' An image needs its stream open while it lives, so the shown one's stream is kept and
+            ' both are released once the next image takes their place.
+            Dim objOldImage As Image = Me.PictureBox1.Image
+            Dim objOldFs As IO.FileStream = m_objFs
+            m_objFs = New IO.FileStream(m_strDataPath & "\" & m_strFileNames(m_intIndex), IO.FileMode.Open, IO.FileAccess.Read)
+            Me.PictureBox1.Image = Image.FromStream(m_objFs)
+            If Not objOldImage Is Nothing Then objOldImage.Dispose()
+            If Not objOldFs Is Nothing Then objOldFs.Close()
 
             Me.PictureBox1.Refresh()
 
