@@ -96,9 +96,9 @@ Public Class ColorfulCube
     ''' </summary>
     Public Sub gsub_setCountUp()
         If Timer1.Enabled Then
-            Dim strsg As String
-            strsg = "タイマーが有効の場合このコマンドは無効です。" & vbCrLf & "タイマーを無効にしますか？"
-            If MsgBox(strsg, MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "BinaryCube") = vbYes Then
+            Dim strMsg As String
+            strMsg = "タイマーが有効の場合このコマンドは無効です。" & vbCrLf & "タイマーを無効にしますか？"
+            If MsgBox(strMsg, MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "BinaryCube") = vbYes Then
                 Timer1.Enabled = False
             Else
                 Exit Sub
